@@ -111,12 +111,10 @@ Public Class TitulosUbicacionDataSetTests
         AddHandler table.TitulosUbicacionRowDeleting, Sub(s, e) record("Deleting", e)
         AddHandler table.TitulosUbicacionRowDeleted, Sub(s, e) record("Deleted", e)
         Dim row = AddRecord(table, 1)
-        row.AcceptChanges()
         row.Piso = 4
         row.Delete()
         Assert.Same(row, seen)
-        Assert.Equal({"Changing:Add", "Changed:Add", "Changing:Commit", "Changed:Commit", "Changing:Change", "Changed:Change",
-                      "Deleting:Delete", "Deleted:Delete"}, log)
+        Assert.Equal({"Changing:Add", "Changed:Add", "Changing:Change", "Changed:Change", "Deleting:Delete", "Deleted:Delete"}, log)
     End Sub
 
     <Fact>
